@@ -1,0 +1,29 @@
+/* Stand-in for Windows' kernel32, which is not to be had here: only GetVersionExA, the one call
+ * the About window makes. It reports the Windows version that the environment variable WINVER
+ * names as "major.minor", as an NT platform (2). With WINVER unset it returns 0 and fills nothing.
+ * Build: gcc -shared -fPIC -o libkernel32.so kernel32.c */
+#include <stdio.h>
+#include <stdlib.h>
+
+typedef struct {
+    int dwOSVersionInfoSize;
+    int dwMajorVersion;
+    int dwMinorVersion;
+    int dwBuildNumber;
+    int dwPlatformId;
+    char szCSDVersion[128];
+} OSVERSIONINFOA;
+
+int GetVersionExA(OSVERSIONINFOA *info)
+{
+    const char *winver = getenv("WINVER");
+    int major = 0, minor = 0;
+    if (winver == NULL || sscanf(winver, "%d.%d", &major, &minor) < 1)
+        return 0;
+    info->dwMajorVersion = major;
+    info->dwMinorVersion = minor;
+    info->dwBuildNumber = 0;
+    info->dwPlatformId = 2;
+    info->szCSDVersion[0] = '\0';
+    return 1;
+}
