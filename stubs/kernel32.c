@@ -18,8 +18,9 @@ int GetVersionExA(OSVERSIONINFOA *info)
 {
     const char *winver = getenv("WINVER");
     int major = 0, minor = 0;
-    if (winver == NULL || sscanf(winver, "%d.%d", &major, &minor) < 1)
+    if (winver == NULL)
         return 0;
+    sscanf(winver, "%d.%d", &major, &minor);
     info->dwMajorVersion = major;
     info->dwMinorVersion = minor;
     info->dwBuildNumber = 0;
