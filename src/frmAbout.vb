@@ -42,8 +42,8 @@ Public Class frmAbout
     MajorVersion = OSinfo.dwMajorVersion
     PlatformId = OSinfo.dwPlatformId
     MinorVersion = OSinfo.dwMinorVersion
-    ' Only versions 5.0, 5.1 and 6.0 set myOSVersionLabel. Any other version leaves it unchanged,
-    ' which is Nothing on first load, so lblOSver shows blank.
+    ' On the NT platform (2) only versions 5.0, 5.1 and 6.0 set myOSVersionLabel. Any other NT version
+    ' leaves it unchanged, which is Nothing on first load, so lblOSver shows blank.
     If PlatformId = 2 Then
       myOSVersion = MajorVersion & "." & MinorVersion
       If myOSVersion = "5.0" Then
@@ -54,13 +54,13 @@ Public Class frmAbout
         myOSVersionLabel = "Windows version: Vista (" & MajorVersion & "." & MinorVersion & ")"
       End If
     ElseIf PlatformId = 1 Then
-      myOSVersion = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
+      myOSVersionLabel = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
     ElseIf MinorVersion = 10 Then
-      myOSVersion = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
+      myOSVersionLabel = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
     ElseIf MinorVersion = 0 Then
-      myOSVersion = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
+      myOSVersionLabel = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
     ElseIf MinorVersion = 90 Then
-      myOSVersion = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
+      myOSVersionLabel = "Windows version: (" & MajorVersion & "." & MinorVersion & ")"
     End If
   End Sub
 

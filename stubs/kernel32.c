@@ -1,6 +1,7 @@
 /* Stand-in for Windows' kernel32, which is not to be had here: only GetVersionExA, the one call
  * the About window makes. It reports the Windows version that the environment variable WINVER
- * names as "major.minor", as an NT platform (2). With WINVER unset it returns 0 and fills nothing.
+ * names as "major.minor", on the platform id that WINPLATFORM names (2, NT, when it is unset).
+ * With WINVER unset it returns 0 and fills nothing.
  * Build: gcc -shared -fPIC -o libkernel32.so kernel32.c */
 #include <stdio.h>
 #include <stdlib.h>
@@ -17,6 +18,7 @@ typedef struct {
 int GetVersionExA(OSVERSIONINFOA *info)
 {
     const char *winver = getenv("WINVER");
+    const char *platform = getenv("WINPLATFORM");
     int major = 0, minor = 0;
     if (winver == NULL)
         return 0;
@@ -24,7 +26,7 @@ int GetVersionExA(OSVERSIONINFOA *info)
     info->dwMajorVersion = major;
     info->dwMinorVersion = minor;
     info->dwBuildNumber = 0;
-    info->dwPlatformId = 2;
+    info->dwPlatformId = platform ? atoi(platform) : 2;
     info->szCSDVersion[0] = '\0';
     return 1;
 }

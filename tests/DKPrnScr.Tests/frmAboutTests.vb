@@ -16,19 +16,21 @@ Public Class frmAboutTests
   End Sub
 
   <Fact>
-  Public Sub Load_shows_the_OS_version_label_only_for_Win2K_XP_and_Vista()
-    Dim cases = New String(,) {{"5.0", "Windows version: Win2K (5.0)"}, {"5.1", "Windows version: WinXP (5.1)"}, {"6.0", "Windows version: Vista (6.0)"}, {"10.0", ""}}
+  Public Sub Load_shows_the_OS_version_label_for_Win2K_XP_Vista_and_the_non_NT_platforms()
+    Dim cases = New String(,) {{"5.0", "2", "Windows version: Win2K (5.0)"}, {"5.1", "2", "Windows version: WinXP (5.1)"}, {"6.0", "2", "Windows version: Vista (6.0)"}, {"10.0", "2", ""}, {"4.10", "1", "Windows version: (4.10)"}}
     Dim saved = Environment.GetEnvironmentVariable("WINVER")
     Try
       For i = 0 To cases.GetUpperBound(0)
         Environment.SetEnvironmentVariable("WINVER", cases(i, 0))
+        Environment.SetEnvironmentVariable("WINPLATFORM", cases(i, 1))
         Using f As New frmAbout()
           f.Show()
-          Assert.Equal(cases(i, 1), f.Controls("lblOSver").Text)
+          Assert.Equal(cases(i, 2), f.Controls("lblOSver").Text)
         End Using
       Next
     Finally
       Environment.SetEnvironmentVariable("WINVER", saved)
+      Environment.SetEnvironmentVariable("WINPLATFORM", Nothing)
     End Try
   End Sub
 
