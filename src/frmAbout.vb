@@ -31,14 +31,13 @@ Public Class frmAbout
   Public myOSVersionLabel As String
 
   Sub myGetOS()
-    Dim rc As Long
     Dim OSinfo As OSVERSIONINFO
     Dim MajorVersion, PlatformId, MinorVersion As Long
 
     ' The size must be set before the call. Len counts five 4-byte Integers plus the 128-character
     ' fixed string: 20 + 128 = 148.
     OSinfo.dwOSVersionInfoSize = Len(OSinfo)
-    rc = GetVersionEx(OSinfo)
+    GetVersionEx(OSinfo)
     MajorVersion = OSinfo.dwMajorVersion
     PlatformId = OSinfo.dwPlatformId
     MinorVersion = OSinfo.dwMinorVersion
@@ -68,9 +67,6 @@ Public Class frmAbout
 
     Dim ci As System.Reflection.AssemblyCopyrightAttribute
     ci = CType(Attribute.GetCustomAttribute(System.Reflection.Assembly.GetExecutingAssembly, GetType(System.Reflection.AssemblyCopyrightAttribute)), System.Reflection.AssemblyCopyrightAttribute)
-
-    Dim cp As System.Reflection.AssemblyDescriptionAttribute
-    cp = CType(Attribute.GetCustomAttribute(System.Reflection.Assembly.GetExecutingAssembly, GetType(System.Reflection.AssemblyDescriptionAttribute)), System.Reflection.AssemblyDescriptionAttribute)
 
     Me.lblName.Text = System.Windows.Forms.Application.ProductName
     Me.lblVersion.Text = "Version: " & System.Windows.Forms.Application.ProductVersion
